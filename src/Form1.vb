@@ -387,6 +387,58 @@ Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Saves page (i, j) as nombre_i_j.png: 37 × 55 stitches of imagenpatron, each a 25-pixel cell
+    ''' in its thread's colour with the thread's symbol from ImageList1 and the grid of dib. Column
+    ''' trac.Maximum, one past the picture, is the key: each thread with its symbol, colour and DMC
+    ''' number. Every page carries the DEMO mark of Label1.
+    ''' </summary>
+    Private Sub guardar1(ByVal i As Integer, ByVal j As Integer, ByVal nombre As String)
+        Dim pagina As Bitmap, gr As Graphics, collens() As Color, pix As Color
+        Dim t As Integer, s As Integer, tt As Integer, ss As Integer, k As Integer, anc As Integer, alt As Integer
+
+        ' The chart's threads in one fixed order: thread k has the symbol image 2k.
+        collens = (From c In imagenpatron.Cast(Of Color)() Where c.A <> 0).Distinct().ToArray()
+
+        pagina = New Bitmap(39 * 25, 57 * 25)
+        gr = Graphics.FromImage(pagina)
+        gr.Clear(Color.White)
+
+        If i = trac.Maximum Then
+            ' The key, 55 threads a column
+            For k = 0 To collens.Count - 1
+                t = 1 + (k \ 55) * 12
+                s = 1 + k Mod 55
+                gr.DrawImage(ImageList1.Images(2 * k), t * 25 + 4, s * 25 + 4)
+                gr.FillRectangle(New SolidBrush(collens(k)), (t + 1) * 25, s * 25, 25, 25)
+                gr.DrawString(dmcn(Array.IndexOf(dmc, Color.FromArgb(collens(k).R, collens(k).G, collens(k).B))), Font, Brushes.Black, (t + 2) * 25, s * 25 + 6)
+            Next k
+        Else
+            ' Stitches of this page inside the picture; the cells past its edge stay blank.
+            anc = Math.Min(37, imagenpatron.GetLength(0) - (i - 1) * 37)
+            alt = Math.Min(55, imagenpatron.GetLength(1) - (j - 1) * 55)
+            For t = 1 To anc
+                For s = 1 To alt
+                    tt = (i - 1) * 37 + t - 1
+                    ss = (j - 1) * 55 + s - 1
+                    pix = imagenpatron(tt, ss)
+                    If pix.A <> 0 Then
+                        gr.FillRectangle(New SolidBrush(pix), t * 25, s * 25, 25, 25)
+                        gr.DrawImage(ImageList1.Images(2 * Array.IndexOf(collens, pix)), t * 25 + 4, s * 25 + 4)
+                    End If
+                    dib(tt, ss, t, s, gr, Pens.White)
+                Next s
+            Next t
+            ' dib draws the top and left edges, so the last column and row are closed here.
+            gr.DrawLine(Pens.Black, (anc + 1) * 25, 25, (anc + 1) * 25, (alt + 1) * 25)
+            gr.DrawLine(Pens.Black, 25, (alt + 1) * 25, (anc + 1) * 25, (alt + 1) * 25)
+        End If
+
+        gr.DrawString(Label1.Text, Label1.Font, New SolidBrush(Label1.ForeColor), 0, pagina.Height / 3)
+        gr.Dispose()
+        pagina.Save(nombre & "_" & i & "_" & j & ".png", Imaging.ImageFormat.Png)
+    End Sub
+
+    ''' <summary>
     ''' Draws the top and left edges of the 25-pixel cell (t, s) as alternating 4-pixel dashes in
     ''' black and pen c. When tt or ss is a multiple of 10, two more lines just before that edge
     ''' mark the 10-stitch boundary.
