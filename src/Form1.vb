@@ -123,8 +123,8 @@ Public Class Form1
                     For kk = 0 To dmccol - 1
                         ' we calculate a distance to the DMC color "kk"
                         '   the displacement on the RGB axes
-                        cua1(kk) = Math.Abs(color1(lc).R - dmc(kk).R) + Math.Abs(color1(lc).G - dmc(kk).G) +
-                                   Math.Abs(color1(lc).B - dmc(kk).B)
+                        cua1(kk) = Math.Abs(Int(color1(lc).R) - dmc(kk).R) + Math.Abs(Int(color1(lc).G) - dmc(kk).G) +
+                                   Math.Abs(Int(color1(lc).B) - dmc(kk).B)
                     Next kk
 
 
@@ -154,8 +154,8 @@ Public Class Form1
                             ' Only indices below nlens are rewritten. The rest keep 10000, above
                             ' the largest possible sum 3 × 255 = 765, so Min only picks a used
                             ' thread.
-                            cua1(C2) = Math.Abs(imageninicial(C1, D1).R - lenscol(C2).R) + Math.Abs(imageninicial(C1, D1).G - lenscol(C2).G) +
-                                       Math.Abs(imageninicial(C1, D1).B - lenscol(C2).B)
+                            cua1(C2) = Math.Abs(Int(imageninicial(C1, D1).R) - lenscol(C2).R) + Math.Abs(Int(imageninicial(C1, D1).G) - lenscol(C2).G) +
+                                       Math.Abs(Int(imageninicial(C1, D1).B) - lenscol(C2).B)
                         Next C2
                         ' we establish which is the closest color*****************************
                         C2 = Array.IndexOf(cua1.ToArray, cua1.Min)              ' that exists in the picture *******************
