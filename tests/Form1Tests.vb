@@ -148,10 +148,15 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub SaveWritesEveryPageAndTheKey()
+    Sub SaveWritesEveryPageAndTheKeyUnlessCancelled()
         Dim picture = User.Picture(40, 60, AddressOf Quarters)
         Dim prefix = Path.Combine(Path.GetDirectoryName(picture), "AH")
         Using form = Opened(picture)
+            Using user As New User(prefix) With {.Answer = DialogResult.Cancel}
+                form.GuardarToolStripMenuItem.PerformClick()
+                Assert.Equal(2, user.Messages.Count)
+            End Using
+            Assert.Empty(Directory.GetFiles(Path.GetDirectoryName(prefix), "AH*"))
             Using user As New User(prefix)
                 form.GuardarToolStripMenuItem.PerformClick()
                 Assert.Equal("Chart saved", user.Messages.Last())
@@ -169,19 +174,6 @@ Public Class Form1Tests
                 Assert.Equal(Color.White.ToArgb(), swatches(4))
                 Assert.Equal(threads.Select(Function(c) c.ToArgb()).OrderBy(Function(c) c), swatches.Take(4).OrderBy(Function(c) c))
             End Using
-        End Using
-    End Sub
-
-    <Fact>
-    Sub SaveCancelledWritesNoPage()
-        Dim picture = User.Picture(40, 60, AddressOf Quarters)
-        Dim prefix = Path.Combine(Path.GetDirectoryName(picture), "AH")
-        Using form = Opened(picture)
-            Using user As New User(prefix) With {.Answer = DialogResult.Cancel}
-                form.GuardarToolStripMenuItem.PerformClick()
-                Assert.Equal(2, user.Messages.Count)
-            End Using
-            Assert.Empty(Directory.GetFiles(Path.GetDirectoryName(prefix), "AH*"))
         End Using
     End Sub
 
