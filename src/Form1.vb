@@ -54,6 +54,7 @@ Public Class Form1
             If ima1.Width * ima1.Height > 500000 Then
                 Cursor = Cursors.Arrow
                 MsgBox("The image size is too large", MsgBoxStyle.Critical)
+                ima1.Dispose()
                 Exit Sub
             ElseIf ima1.Width * ima1.Height > 200000 Then
                 MsgBox("The image size can make the program go slow", MsgBoxStyle.Exclamation)
@@ -589,6 +590,7 @@ Public Class Form1
                 End If
             Next u
         Next q
+        gr.Dispose()
 
         Cursor = Cursors.Arrow
     End Sub
