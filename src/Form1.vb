@@ -394,7 +394,7 @@ Public Class Form1
     ''' number. Every page carries the DEMO mark of Label1.
     ''' </summary>
     Private Sub guardar1(ByVal i As Integer, ByVal j As Integer, ByVal nombre As String)
-        Dim pagina As Bitmap, gr As Graphics, collens() As Color, pix As Color
+        Dim pagina As Bitmap, gr As Graphics, collens() As Color, pix As Color, pincel As New SolidBrush(Color.White)
         Dim t As Integer, s As Integer, tt As Integer, ss As Integer, k As Integer, anc As Integer, alt As Integer
 
         ' The chart's threads in one fixed order: thread k has the symbol image 2k.
@@ -410,7 +410,8 @@ Public Class Form1
                 t = 1 + (k \ 55) * 12
                 s = 1 + k Mod 55
                 gr.DrawImage(ImageList1.Images(2 * k), t * 25 + 4, s * 25 + 4)
-                gr.FillRectangle(New SolidBrush(collens(k)), (t + 1) * 25, s * 25, 25, 25)
+                pincel.Color = collens(k)
+                gr.FillRectangle(pincel, (t + 1) * 25, s * 25, 25, 25)
                 gr.DrawString(dmcn(Array.IndexOf(dmc, Color.FromArgb(collens(k).R, collens(k).G, collens(k).B))), Font, Brushes.Black, (t + 2) * 25, s * 25 + 6)
             Next k
         Else
@@ -423,7 +424,8 @@ Public Class Form1
                     ss = (j - 1) * 55 + s - 1
                     pix = imagenpatron(tt, ss)
                     If pix.A <> 0 Then
-                        gr.FillRectangle(New SolidBrush(pix), t * 25, s * 25, 25, 25)
+                        pincel.Color = pix
+                        gr.FillRectangle(pincel, t * 25, s * 25, 25, 25)
                         gr.DrawImage(ImageList1.Images(2 * Array.IndexOf(collens, pix)), t * 25 + 4, s * 25 + 4)
                     End If
                     dib(tt, ss, t, s, gr, Pens.White)
@@ -434,9 +436,12 @@ Public Class Form1
             gr.DrawLine(Pens.Black, 25, (alt + 1) * 25, (anc + 1) * 25, (alt + 1) * 25)
         End If
 
-        gr.DrawString(Label1.Text, Label1.Font, New SolidBrush(Label1.ForeColor), 0, pagina.Height / 3)
+        pincel.Color = Label1.ForeColor
+        gr.DrawString(Label1.Text, Label1.Font, pincel, 0, pagina.Height / 3)
+        pincel.Dispose()
         gr.Dispose()
         pagina.Save(nombre & "_" & i & "_" & j & ".png", Imaging.ImageFormat.Png)
+        pagina.Dispose()
     End Sub
 
     ''' <summary>
