@@ -34,9 +34,9 @@ Public Class Form1
 
     Private Sub AbrirToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles AbrirToolStripMenuItem.Click
         Dim j, i As Integer, nf As String, pix As Color, distmin As Integer, kk As Integer, lc As Integer, ff As String
-        Dim lenscol(446) As Color, lensref(446) As String, nlens As Integer, ima1, ima2 As Bitmap, dmccol As Integer
+        Dim lenscol(446) As Color, lensref(446) As String, nlens As Integer, ima1 As Bitmap, dmccol As Integer
         Dim cua1(446) As Integer, colimg() As Object, color1() As Color, pix1 As Color
-        Dim C1, C2, C3, D1, D2, D3, D4 As Integer
+        Dim C1, C2, D1 As Integer
 
         Abrir.FileName = ""         ' To clear the default name
         Abrir.Filter = "Image files|*.BMP; *.GIF; *.EXIF; *.JPG; *.PNG; *.TIFF"
@@ -106,7 +106,6 @@ Public Class Form1
             ReDim lenscol(446), lensref(446), cua1(446)
             ReDim color1(colimg.Count - 1)
 
-            ima2 = New Bitmap(PictureBox3.Image)
             ima1 = New Bitmap(PictureBox3.Image)
 
             ' 447 is the number of palette entries loaded in Form1_Load (indices 0 to 446).
@@ -210,23 +209,18 @@ Public Class Form1
     ''' count actually used.
     ''' </summary>
     Sub patron(ByVal n As Object)
-        Dim lenscol(446), lensref(446), lensref2(446) As Integer
         Dim msk(n - 1) As Integer, msr(n - 1) As Integer, msg(n - 1) As Integer, msb(n - 1) As Integer, msnam(n - 1) As String, Image2 As Bitmap, Image3 As Bitmap
-        Dim dmccolre(446), tabdistdmc(201000) As Integer, dmccol(PictureBox3.Image.Width * PictureBox3.Image.Height - 1) As Object
-        Dim lc, zz, nlens As Integer, j As Integer, cua1(), cua2(), obtdis() As Integer, coedit1() As Object
-        Dim numcol As Integer, colimg() As Object, H3, H4 As Integer
+        Dim dmccolre(446) As Integer
+        Dim lc, zz, nlens As Integer, j As Integer, obtdis() As Integer, coedit1() As Object
+        Dim colimg() As Object, H3, H4 As Integer
 
         Image2 = New Bitmap(PictureBox3.Image)
         Image3 = New Bitmap(PictureBox3.Image)
-
-        cua1 = (From nx In dmccolre Let cua = 10000 Select cua).ToArray
-        cua2 = (From nx In tabdistdmc Let cua = 10000 Select cua).ToArray
 
         PictureBox2.Enabled = True
 
         Cursor = Cursors.WaitCursor
 
-        numcol = 447
         colimg = imageninicial.Cast(Of Object).Distinct().ToArray()
 
         ' It returns the number of colors available *******************
@@ -347,7 +341,7 @@ Public Class Form1
     ''' pages, and Cancel stops at once.
     ''' </summary>
     Private Sub guarda()
-        Dim nfi As String, contag As Integer, ll As Integer, i As Integer, j As Integer
+        Dim contag As Integer, ll As Integer, i As Integer, j As Integer
 
         ll = 0
         guardar.CheckPathExists = True
