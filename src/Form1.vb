@@ -129,7 +129,7 @@ Public Class Form1
 
 
                     ' once the nearest color is chosen
-                    kk = Array.IndexOf(cua1.ToArray, cua1.Min)                      ' Which is closest
+                    kk = Array.IndexOf(cua1, cua1.Min)                      ' Which is closest
                     ' Entries are deduplicated by thread name, so lenscol holds each thread once
                     ' and nlens stays at or below 447.
                     If Not lensref.Contains(dmcn(kk)) Then                          ' if it is already not taken.
@@ -158,7 +158,7 @@ Public Class Form1
                                        Math.Abs(Int(imageninicial(C1, D1).B) - lenscol(C2).B)
                         Next C2
                         ' we establish which is the closest color*****************************
-                        C2 = Array.IndexOf(cua1.ToArray, cua1.Min)              ' that exists in the picture *******************
+                        C2 = Array.IndexOf(cua1, cua1.Min)              ' that exists in the picture *******************
                         ' assigning to the pixel of the image that closest color//////////
                         pix1 = Color.FromArgb(lenscol(C2).R, lenscol(C2).G, lenscol(C2).B)
                         ' imageninicial now holds exact palette colours with alpha 255. patron
@@ -304,7 +304,7 @@ Public Class Form1
                     ' transparent slot when there is one. Opaque black is 256 away from it.
                     obtdis(lc) = Math.Abs(imageninicial(zz, j).A - msk(lc)) + Math.Abs(imageninicial(zz, j).R - msr(lc)) + Math.Abs(imageninicial(zz, j).G - msg(lc)) + Math.Abs(imageninicial(zz, j).B - msb(lc))
                 Next lc
-                lc = Array.IndexOf(obtdis.ToArray, obtdis.Min)
+                lc = Array.IndexOf(obtdis, obtdis.Min)
                 imagenpatron(zz, j) = Color.FromArgb(msk(lc), msr(lc), msg(lc), msb(lc))
                 Image2.SetPixel(zz, j, imagenpatron(zz, j))
             Next j
