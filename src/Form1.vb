@@ -108,8 +108,7 @@ Public Class Form1
 
             ima1 = New Bitmap(PictureBox3.Image)
 
-            ' 447 is the number of palette entries loaded in Form1_Load (indices 0 to 446).
-            dmccol = 447
+            dmccol = dmc.Length
             nlens = 0
 
             For j = 0 To colimg.Count - 1
@@ -183,10 +182,9 @@ Public Class Form1
 
             If transparencia Then MsgBox("The image has transparency")
 
-            ' 153 is the designer Maximum of ncol. patron must run before bordado, which reads
-            ' imagenpatron and PictureBox4.Image.
-            ncol.Value = 153
-            patron(153)
+            ' patron must run before bordado, which reads imagenpatron and PictureBox4.Image.
+            ncol.Value = ncol.Maximum
+            patron(ncol.Maximum)
             bordado()
 
             GuardarToolStripMenuItem.Enabled = True
