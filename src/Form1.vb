@@ -8,7 +8,7 @@ Public Class Form1
     Dim dmc(446) As Color
     Dim dmcn(446) As String
     Dim transparencia As Boolean = False
-    Dim chi As Boolean = False  ' chi for move the form
+    Dim moviendo As Boolean = False  ' True while the form is being dragged
     Dim xx As Single
     Dim yy As Single
 
@@ -33,7 +33,7 @@ Public Class Form1
     End Sub
 
     Private Sub AbrirToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles AbrirToolStripMenuItem.Click
-        Dim j, i As Integer, nf As String, pix As Color, distmin As Integer, kk As Integer, lc As Integer, ff As String
+        Dim j, i As Integer, nf As String, pix As Color, aclarado As Integer, kk As Integer, lc As Integer, ff As String
         Dim lenscol(446) As Color, lensref(446) As String, nlens As Integer, ima1 As Bitmap, dmccol As Integer
         Dim cua1(446) As Integer, colimg() As Object, color1() As Color, pix1 As Color
         Dim C1, C2, D1 As Integer
@@ -73,15 +73,15 @@ Public Class Form1
                     ' For kept pixels, 255 - A is added to each channel and capped at 255, which
                     ' lightens part-transparent pixels. For example, A = 200 and R = 100 give 55 +
                     ' 100 = 155.
-                    distmin = (255 - pix.A)
-                    If distmin < 0 Then distmin = 0
+                    aclarado = (255 - pix.A)
+                    If aclarado < 0 Then aclarado = 0
                     If pix.A > 192 Then
                         Dim MC1 As Integer
-                        If (distmin + pix.R) > 255 Then MC1 = 255 Else MC1 = distmin + pix.R
+                        If (aclarado + pix.R) > 255 Then MC1 = 255 Else MC1 = aclarado + pix.R
                         Dim MC2 As Integer
-                        If (distmin + pix.G) > 255 Then MC2 = 255 Else MC2 = distmin + pix.G
+                        If (aclarado + pix.G) > 255 Then MC2 = 255 Else MC2 = aclarado + pix.G
                         Dim MC3 As Integer
-                        If (distmin + pix.B) > 255 Then MC3 = 255 Else MC3 = distmin + pix.B
+                        If (aclarado + pix.B) > 255 Then MC3 = 255 Else MC3 = aclarado + pix.B
                         pix = Color.FromArgb(255, MC1, MC2, MC3)
                     Else            ' Transparent pixel
                         transparencia = True
@@ -660,35 +660,35 @@ Public Class Form1
     ''' xx and yy keep the grab point.
     ''' </summary>
     Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
-        chi = True
+        moviendo = True
         xx = e.X
         yy = e.Y
     End Sub
 
     Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
-        If chi Then
+        If moviendo Then
             Location = New Point(Location.X - xx + e.X, Location.Y - yy + e.Y)
         End If
     End Sub
 
     Private Sub Form1_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
-        chi = False
+        moviendo = False
     End Sub
 
     Private Sub MenuStrip1_MouseDown(sender As Object, e As MouseEventArgs) Handles MenuStrip1.MouseDown
-        chi = True
+        moviendo = True
         xx = e.X
         yy = e.Y
     End Sub
 
     Private Sub MenuStrip1_MouseMove(sender As Object, e As MouseEventArgs) Handles MenuStrip1.MouseMove
-        If chi Then
+        If moviendo Then
             Location = New Point(Location.X - xx + e.X, Location.Y - yy + e.Y)
         End If
     End Sub
 
     Private Sub MenuStrip1_MouseUp(sender As Object, e As MouseEventArgs) Handles MenuStrip1.MouseUp
-        chi = False
+        moviendo = False
     End Sub
 
     Private Sub AjudaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AjudaToolStripMenuItem.Click
